@@ -1,0 +1,5 @@
+Partial Class IXNERIX_Lease
+    Inherits System.Windows.Forms.Form
+
+
+End Class

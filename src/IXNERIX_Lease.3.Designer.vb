@@ -1,0 +1,4 @@
+Partial Class IXNERIX_Lease
+    Inherits System.Windows.Forms.Form
+
+End Class
