@@ -138,7 +138,7 @@ Public Class IXNERIX_ProjSel
         If ListBox1.SelectedItems.Count > 0 Then
             Proj_ID = Trim(Mid(ListBox1.Text, 98, 20))
             Call Load_Info()
-            IXNERIX_ProjInfo.ShowDialog()
+            IXNERIX_ProjInfo2.ShowDialog()
         Else
             MsgBox("Project has not been selected!", MsgBoxStyle.Information, " Project Selection ...")
 

@@ -1,4 +1,0 @@
-Partial Class IXNERIX_Lease
-    Inherits System.Windows.Forms.Form
-
-End Class
