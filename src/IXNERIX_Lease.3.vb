@@ -575,6 +575,208 @@ Partial Public Class IXNERIX_Lease
         End If
     End Sub
 
+    '*********************************************************************
+    '********************** Screen Start-up ******************************
+    '*********************************************************************
+
+    ''' <summary>
+    ''' Runs the start-up checks (registration, master files, tenant database) before the screen
+    ''' is used, then starts with no project, an empty entry and the set count shown.
+    ''' </summary>
+    Private Sub IXNERIX_Lease_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Cursor = Cursors.WaitCursor
+        Get_Sys_Info()
+        Clr_Proj_Var()
+        Clear_Screen()
+        Show_Count()
+        Me.Cursor = Cursors.Default
+    End Sub
+
+    ''' <summary>
+    ''' Empties the tenant variables and the screen. Fill__Main_Screen shows blank lease dates as
+    ''' "//", so those three boxes are emptied after it.
+    ''' </summary>
+    Private Sub Clear_Screen()
+        Clr_Tnt_Var()
+        Fill__Main_Screen()
+        Tx27.Text = ""
+        Tx28.Text = ""
+        Tx29.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' Shows Lease_Cnt, and enables Print only while sets remain.
+    ''' </summary>
+    Private Sub Show_Count()
+        Lbl_Count.Text = Lease_Cnt
+        If Lease_Cnt > 0 Then
+            Cmd_Print.Enabled = True
+        Else
+            Cmd_Print.Enabled = False
+        End If
+    End Sub
+
+    '*********************************************************************
+    '********************** Family Members Alien *************************
+    '*********************************************************************
+
+    Private Sub Chk1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk1.CheckedChanged
+        If Chk1.Checked = True Then Tnt1A = 1 Else Tnt1A = 0
+    End Sub
+
+    Private Sub Chk2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk2.CheckedChanged
+        If Chk2.Checked = True Then Tnt2A = 1 Else Tnt2A = 0
+    End Sub
+
+    Private Sub Chk3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk3.CheckedChanged
+        If Chk3.Checked = True Then Tnt3A = 1 Else Tnt3A = 0
+    End Sub
+
+    Private Sub Chk4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk4.CheckedChanged
+        If Chk4.Checked = True Then Tnt4A = 1 Else Tnt4A = 0
+    End Sub
+
+    Private Sub Chk5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk5.CheckedChanged
+        If Chk5.Checked = True Then Tnt5A = 1 Else Tnt5A = 0
+    End Sub
+
+    Private Sub Chk6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk6.CheckedChanged
+        If Chk6.Checked = True Then Tnt6A = 1 Else Tnt6A = 0
+    End Sub
+
+    Private Sub Chk7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk7.CheckedChanged
+        If Chk7.Checked = True Then Tnt7A = 1 Else Tnt7A = 0
+    End Sub
+
+    Private Sub Chk8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk8.CheckedChanged
+        If Chk8.Checked = True Then Tnt8A = 1 Else Tnt8A = 0
+    End Sub
+
+    Private Sub Chk9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk9.CheckedChanged
+        If Chk9.Checked = True Then Tnt9A = 1 Else Tnt9A = 0
+    End Sub
+
+    Private Sub Chk10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk10.CheckedChanged
+        If Chk10.Checked = True Then Tnt10A = 1 Else Tnt10A = 0
+    End Sub
+
+    '*********************************************************************
+    '********************** Command Buttons ******************************
+    '*********************************************************************
+
+    ''' <summary>
+    ''' Old_ID keeps the current project, which Project Selection's Cancel puts back.
+    ''' </summary>
+    Private Sub Cmd_Proj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmd_Proj.Click
+        Old_ID = Proj_ID
+        IXNERIX_ProjSel.ShowDialog()
+    End Sub
+
+    Private Sub Cmd_Retrieve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmd_Retrieve.Click
+        IXNERIX_TntSel.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Saves only an entry that passes Varify_Info, then shows the household as packed by it.
+    ''' </summary>
+    Private Sub Cmd_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmd_Save.Click
+        Me.Cursor = Cursors.WaitCursor
+        Varify_Info()
+        If Cncl = 0 Then
+            Save_Tnt_Info()
+            Fill__Main_Screen()
+        End If
+        Me.Cursor = Cursors.Default
+    End Sub
+
+    Private Sub Cmd_Clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmd_Clear.Click
+        Check_If_Saved()
+        If Save_Chk = 1 Then
+            If MsgBox("Information has not been saved!  Clear it anyway?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, " Clear ...") = MsgBoxResult.No Then Exit Sub
+        End If
+        Clear_Screen()
+    End Sub
+
+    ''' <summary>
+    ''' Prints only a complete entry that has been saved; the print dialog charges the set count,
+    ''' which is shown again afterwards.
+    ''' </summary>
+    Private Sub Cmd_Print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmd_Print.Click
+        Varify_Info()
+        If Cncl = 1 Then Exit Sub
+        Check_If_Saved()
+        If Save_Chk = 1 Then
+            MsgBox("Information has not been saved!  Save it before printing.", MsgBoxStyle.Information, " Print ...")
+            Exit Sub
+        End If
+        IXNERIX_Prt.ShowDialog()
+        Show_Count()
+    End Sub
+
+    '*********************************************************************
+    '********************** Menu *****************************************
+    '*********************************************************************
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Asks before leaving when Varify_Info_Exit flags the entry or Check_If_Saved finds unsaved
+    ''' changes; No keeps the program open.
+    ''' </summary>
+    Private Sub IXNERIX_Lease_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Varify_Info_Exit()
+        Check_If_Saved()
+        If Cncl = 1 Or Save_Chk = 1 Then
+            If MsgBox("Information has not been saved!  Exit anyway?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, " Exit ...") = MsgBoxResult.No Then e.Cancel = True
+        End If
+    End Sub
+
+    Private Sub UserRentalAgreementSetListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserRentalAgreementSetListToolStripMenuItem.Click
+        Preview_List("ixnerix_rptlst.RPT")
+    End Sub
+
+    Private Sub RASetCountUsageHistoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RASetCountUsageHistoryToolStripMenuItem.Click
+        Preview_List("ixnerix_usage.RPT")
+    End Sub
+
+    ''' <summary>
+    ''' Previews one of the lists in the system database, RRHAKSSYS.MDB, as the test page is.
+    ''' </summary>
+    Private Sub Preview_List(ByVal Rpt_File As String)
+        Rpt_MDB1 = App_Path + "\RRHAKSSYS.MDB"
+        Rpt_Name = (App_Path + "\" + Rpt_File)
+        CryRpt.Load(Rpt_Name)
+        With CrConnectionInfo
+            .DatabaseName = Rpt_MDB1
+            .UserID = "admin"
+            .Password = "YOUR_DB_PASSWORD"
+        End With
+        CrTables = CryRpt.Database.Tables
+        For Each CrTable In CrTables
+            CrTableLogonInfo = CrTable.LogOnInfo
+            CrTableLogonInfo.ConnectionInfo = CrConnectionInfo
+            CrTable.ApplyLogOnInfo(CrTableLogonInfo)
+        Next
+        IXNERIX_Rpt_View.CRViewer1.ReportSource = CryRpt
+        IXNERIX_Rpt_View.CRViewer1.Refresh()
+        IXNERIX_Rpt_View.ShowDialog()
+    End Sub
+
+    Private Sub UpdateRASetsCountToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateRASetsCountToolStripMenuItem.Click
+        IXNERIX_Update_Sets_Count.ShowDialog()
+    End Sub
+
+    Private Sub HelpTopicsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpTopicsToolStripMenuItem.Click
+        Dim S As String = Replace(App_Path.Trim, " ", "%20")
+        Process.Start((App_Path & "\HM2GO.EXE"), " /P:8810 /T:0 /PRJ:" & S & "\help\index.html")
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        IXNERIX_About.ShowDialog()
+    End Sub
+
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try

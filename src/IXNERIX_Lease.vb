@@ -3,7 +3,212 @@ Imports System.ComponentModel
 Partial Public Class IXNERIX_Lease
     Inherits System.Windows.Forms.Form
 
+#Region "Unit and Tenant 1"
+    ''' <summary>
+    ''' Up from the unit number goes back to Tx36, the last amount, whose Enter and Down lead here.
+    ''' </summary>
+    Private Sub Tx1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tx1.TextChanged
+    End Sub
+    Private Sub Tx1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tx1.Enter
+        Tx1.ForeColor = Color.Blue
+        Tx1.MaxLength = 50
+        Tx1.SelectionStart = 0
+        Tx1.SelectionLength = Len(Tx1.Text)
+    End Sub
+    Private Sub Tx1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tx1.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If Tx2.CanFocus Then Tx2.Focus()
+        ElseIf e.KeyCode = Keys.Up Then
+            If Tx36.CanFocus Then Tx36.Focus()
+        ElseIf e.KeyCode = Keys.Down Then
+            If Tx2.CanFocus Then Tx2.Focus()
+        End If
+    End Sub
+    Private Sub Tx1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Tx1.Validating
+        IXNERIX_Var.Unit_No = Tx1.Text.Trim
+        Tx1.ForeColor = Color.Black
+    End Sub
+    Private Sub Tx2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tx2.TextChanged
+    End Sub
+    Private Sub Tx2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tx2.Enter
+        Tx2.ForeColor = Color.Blue
+        Tx2.MaxLength = 50
+        Tx2.SelectionStart = 0
+        Tx2.SelectionLength = Len(Tx2.Text)
+    End Sub
+    Private Sub Tx2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tx2.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If Tx44.CanFocus Then Tx44.Focus()
+        ElseIf e.KeyCode = Keys.Up Then
+            If Tx1.CanFocus Then Tx1.Focus()
+        ElseIf e.KeyCode = Keys.Down Then
+            If Tx44.CanFocus Then Tx44.Focus()
+        End If
+    End Sub
+    ''' <summary>
+    ''' Stores the unit address; Enter and Down go on to the city box, Tx44.
+    ''' </summary>
+    Private Sub Tx2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Tx2.Validating
+        IXNERIX_Var.Unit_Add = Tx2.Text.Trim
+        Tx2.ForeColor = Color.Black
+    End Sub
+    Private Sub Tx3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tx3.TextChanged
+    End Sub
+    Private Sub Tx3_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tx3.Enter
+        Tx3.ForeColor = Color.Blue
+        Tx3.MaxLength = 30
+        Tx3.SelectionStart = 0
+        Tx3.SelectionLength = Len(Tx3.Text)
+    End Sub
+    Private Sub Tx3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tx3.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If Tx4.CanFocus Then Tx4.Focus()
+        ElseIf e.KeyCode = Keys.Up Then
+            If Tx45.CanFocus Then Tx45.Focus()
+        ElseIf e.KeyCode = Keys.Down Then
+            If Tx4.CanFocus Then Tx4.Focus()
+        End If
+    End Sub
+    ''' <summary>
+    ''' Sets the head tenant's name that Tx4_Validating reads.
+    ''' </summary>
+    Private Sub Tx3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Tx3.Validating
+        IXNERIX_Var.Tnt1 = Tx3.Text.Trim
+        Tx3.ForeColor = Color.Black
+    End Sub
+    Private Sub Tx4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tx4.TextChanged
+    End Sub
+    ''' <summary>
+    ''' Strips the slashes from the displayed birth date for editing, as Tx10_Enter does.
+    ''' </summary>
+    Private Sub Tx4_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tx4.Enter
+        Tx4.ForeColor = Color.Blue
+        Tx4.Text = Mid(Tx4.Text, 1, 2) & Mid(Tx4.Text, 4, 2) & Mid(Tx4.Text, 7, 4)
+        Tx4.MaxLength = 8
+        Tx4.SelectionStart = 0
+        Tx4.SelectionLength = Len(Tx4.Text)
+    End Sub
+    Private Sub Tx4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tx4.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If Tx5.CanFocus Then Tx5.Focus()
+        ElseIf e.KeyCode = Keys.Up Then
+            If Tx3.CanFocus Then Tx3.Focus()
+        ElseIf e.KeyCode = Keys.Down Then
+            If Tx5.CanFocus Then Tx5.Focus()
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same check as Tx7_Validating, for the head tenant, writing IXNERIX_Var.Tnt1_BD.
+    ''' </summary>
+    Private Sub Tx4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Tx4.Validating
+
+        IXNERIX_Var.Tnt1_BD = ""
+
+        If Tx4.Text.Trim = "" And IXNERIX_Var.Tnt1.Trim <> "" Then
+            MsgBox("Member #1 - Birth Date must be filled In!", MsgBoxStyle.Exclamation, " Entry Validation ...")
+            Tx4.Focus()
+        ElseIf Tx4.Text.Trim <> "" And IXNERIX_Var.Tnt1.Trim = "" Then
+            Tx4.Text = ""
+            Tx4.MaxLength = 10
+            Tx4.ForeColor = Color.Black
+            MsgBox("Member #1 - Name must be filled In!", MsgBoxStyle.Exclamation, " Entry Validation ...")
+            Tx3.Focus()
+        ElseIf Tx4.Text.Trim = "" And IXNERIX_Var.Tnt1.Trim = "" Then
+            Tx4.Text = ""
+            Tx4.MaxLength = 10
+            Tx4.ForeColor = Color.Black
+        ElseIf Len(Trim(Tx4.Text)) <> 8 Then
+            MsgBox("Member #1 - Birth Date is not a valid date!", MsgBoxStyle.Exclamation, " Entry Validation ...")
+            Tx4.Text = ""
+            If Tx4.CanFocus Then Tx4.Focus()
+        Else
+            Dim CPR1 As String = Mid(Tx4.Text, 5, 4) & "," & Mid(Tx4.Text, 1, 2) & "," & Mid(Tx4.Text, 3, 2)
+            If IsDate(CPR1) = True Then
+                IXNERIX_Var.Tnt1_BD = Tx4.Text.Trim
+                Tx4.MaxLength = 10
+                Tx4.Text = Mid(Tx4.Text, 1, 2) & "/" & Mid(Tx4.Text, 3, 2) & "/" & Mid(Tx4.Text, 5, 4)
+                Tx4.ForeColor = Color.Black
+            Else
+                MsgBox("Member #1 - Birth Date is not a valid date!", MsgBoxStyle.Exclamation, " Entry Validation ...")
+                Tx4.Text = ""
+                If Tx4.CanFocus Then Tx4.Focus()
+            End If
+        End If
+
+    End Sub
+    Private Sub Tx5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tx5.TextChanged
+    End Sub
+    Private Sub Tx5_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tx5.Enter
+        Tx5.ForeColor = Color.Blue
+        Tx5.MaxLength = 30
+        Tx5.SelectionStart = 0
+        Tx5.SelectionLength = Len(Tx5.Text)
+    End Sub
+    Private Sub Tx5_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tx5.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If Tx6.CanFocus Then Tx6.Focus()
+        ElseIf e.KeyCode = Keys.Up Then
+            If Tx4.CanFocus Then Tx4.Focus()
+        ElseIf e.KeyCode = Keys.Down Then
+            If Tx6.CanFocus Then Tx6.Focus()
+        End If
+    End Sub
+    ''' <summary>
+    ''' Stores the head tenant's relationship without checks.
+    ''' </summary>
+    Private Sub Tx5_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Tx5.Validating
+        IXNERIX_Var.Tnt1_RHead = Tx5.Text.Trim
+        Tx5.ForeColor = Color.Black
+    End Sub
+
+#End Region
+
 #Region "Tenant 2"
+    Private Sub Tx6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tx6.TextChanged
+    End Sub
+    Private Sub Tx6_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tx6.Enter
+        Tx6.ForeColor = Color.Blue
+        Tx6.MaxLength = 30
+        Tx6.SelectionStart = 0
+        Tx6.SelectionLength = Len(Tx6.Text)
+    End Sub
+    Private Sub Tx6_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tx6.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If Tx7.CanFocus Then Tx7.Focus()
+        ElseIf e.KeyCode = Keys.Up Then
+            If Tx5.CanFocus Then Tx5.Focus()
+        ElseIf e.KeyCode = Keys.Down Then
+            If Tx7.CanFocus Then Tx7.Focus()
+        End If
+    End Sub
+    ''' <summary>
+    ''' Sets the member 2 name that Tx7_Validating reads.
+    ''' </summary>
+    Private Sub Tx6_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Tx6.Validating
+        IXNERIX_Var.Tnt2 = Tx6.Text.Trim
+        Tx6.ForeColor = Color.Black
+    End Sub
+    Private Sub Tx7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tx7.TextChanged
+    End Sub
+    ''' <summary>
+    ''' Strips the slashes from the displayed birth date for editing, as Tx10_Enter does.
+    ''' </summary>
+    Private Sub Tx7_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tx7.Enter
+        Tx7.ForeColor = Color.Blue
+        Tx7.Text = Mid(Tx7.Text, 1, 2) & Mid(Tx7.Text, 4, 2) & Mid(Tx7.Text, 7, 4)
+        Tx7.MaxLength = 8
+        Tx7.SelectionStart = 0
+        Tx7.SelectionLength = Len(Tx7.Text)
+    End Sub
+    Private Sub Tx7_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tx7.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If Tx8.CanFocus Then Tx8.Focus()
+        ElseIf e.KeyCode = Keys.Up Then
+            If Tx6.CanFocus Then Tx6.Focus()
+        ElseIf e.KeyCode = Keys.Down Then
+            If Tx8.CanFocus Then Tx8.Focus()
+        End If
+    End Sub
     ''' <summary>
     ''' Checks member 2's birth date against the name already stored in IXNERIX_Var.Tnt2, and on
     ''' success leaves the digit form in Tnt2_BD and the slashed form in the box. Every failing path

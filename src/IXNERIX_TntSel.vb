@@ -315,7 +315,7 @@ Public Class IXNERIX_TntSel
                 T_Tnt6_RHead = Tnt6_RHead
                 T_Tnt7_RHead = Tnt7_RHead
                 T_Tnt8_RHead = Tnt8_RHead
-                T_Tnt10_RHead = Tnt9_RHead
+                T_Tnt9_RHead = Tnt9_RHead
                 T_Tnt10_RHead = Tnt10_RHead
                 T_GMC = GMC
                 T_Tnt_Rnt = Tnt_Rnt

@@ -995,7 +995,7 @@ Module IXNERIX_Verify
             T_Tnt6_RHead = Tnt6_RHead
             T_Tnt7_RHead = Tnt7_RHead
             T_Tnt8_RHead = Tnt8_RHead
-            T_Tnt10_RHead = Tnt9_RHead
+            T_Tnt9_RHead = Tnt9_RHead
             T_Tnt10_RHead = Tnt10_RHead
             T_GMC = GMC
             T_Tnt_Rnt = Tnt_Rnt
@@ -1201,7 +1201,7 @@ Module IXNERIX_Verify
                 T_Tnt6_RHead = Tnt6_RHead
                 T_Tnt7_RHead = Tnt7_RHead
                 T_Tnt8_RHead = Tnt8_RHead
-                T_Tnt10_RHead = Tnt9_RHead
+                T_Tnt9_RHead = Tnt9_RHead
                 T_Tnt10_RHead = Tnt10_RHead
 
                 T_GMC = GMC
@@ -1822,7 +1822,7 @@ Module IXNERIX_Verify
                                                                                                                                                                                 Exit Sub
 
                                                                                                                                                                             Else
-                                                                                                                                                                                If T_Tnt10_RHead.Trim <> Tnt9_RHead.Trim Then
+                                                                                                                                                                                If T_Tnt9_RHead.Trim <> Tnt9_RHead.Trim Then
                                                                                                                                                                                     Save_Chk = 1
                                                                                                                                                                                     Exit Sub
 
