@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class IXNERIX_No_Leases_Used
     Inherits System.Windows.Forms.Form
 
