@@ -353,10 +353,9 @@ Partial Class IXNERIX_Lease
         'Label4
         '
         Me.Label4.AutoSize = True
-        Me.Label4.Location = New System.Drawing.Point(10, 20)
+        Me.Label4.Location = New System.Drawing.Point(3, 43)
         Me.Label4.Name = "Label4"
-        Me.Label4.Text = "#"
-        Me.Label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.Text = "Head"
         '
         'Label5
         '
