@@ -12,6 +12,7 @@ Friend Class Dialogs
     Private ReadOnly Busy As New List(Of Form)
     Private ReadOnly Act As Action(Of Form)
     Private ReadOnly Answer As DialogResult
+    Private Failure As Exception
 
     Private Sub New(ByVal Act As Action(Of Form), ByVal Answer As DialogResult)
         Me.Act = Act
@@ -48,8 +49,6 @@ Friend Class Dialogs
             Top.BeginInvoke(New MethodInvoker(Sub() Work(Top)))
         End If
     End Sub
-
-    Private Failure As Exception
 
     Private Sub Work(ByVal Top As Form)
         Try
