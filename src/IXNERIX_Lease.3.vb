@@ -722,6 +722,17 @@ Partial Public Class IXNERIX_Lease
     End Sub
 
     ''' <summary>
+    ''' The Exit item and the close button reach this through Form.Close. Mono raises every box's
+    ''' Validating handler here, where Windows validates only the box being edited; the others show
+    ''' their display form (MM/DD/YYYY, grouped amounts), which their handlers take for bad entries.
+    ''' Moving the focus off the box being edited validates that box alone.
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Cmd_Save.Focus()
+        Return True
+    End Function
+
+    ''' <summary>
     ''' Asks before leaving when Varify_Info_Exit flags the entry or Check_If_Saved finds unsaved
     ''' changes; No keeps the program open.
     ''' </summary>

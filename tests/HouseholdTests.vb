@@ -88,18 +88,21 @@ Public Class HouseholdTests
     End Sub
 
     <Fact>
-    Public Sub Exit_asks_only_while_work_is_unsaved()
+    Public Sub Closing_the_filled_main_screen_asks_only_while_work_is_unsaved()
         Fresh()
+        Lease.Show()
         Enter_Lease()
-        Dim Closing As New FormClosingEventArgs(CloseReason.UserClosing, False)
-        Assert.Equal({"Information has not been saved!  Exit anyway?"}, Dialogs.Run(Sub() Dialogs.Fire(Lease, "OnFormClosing", Closing), Answer:=DialogResult.No))
-        Assert.True(Closing.Cancel)
+        Dialogs.Fire(Lease.Cmd_Save, "OnClick")
+        Lease.Tx6.Focus()
+        Lease.Tx6.Text = "Bob Renamed"
+        Assert.Equal({"Information has not been saved!  Exit anyway?"}, Dialogs.Run(AddressOf Lease.Close, Answer:=DialogResult.No))
+        Assert.True(Lease.Visible)
+        Assert.Equal({"Bob Renamed", "03/15/1980", "02/01/2025"}, {Tnt2, Lease.Tx4.Text, Lease.Tx28.Text})
 
-        Varify_Info()
-        Save_Tnt_Info()
-        Closing = New FormClosingEventArgs(CloseReason.UserClosing, False)
-        Assert.Empty(Dialogs.Run(Sub() Dialogs.Fire(Lease, "OnFormClosing", Closing)))
-        Assert.False(Closing.Cancel)
+        Dialogs.Fire(Lease.Cmd_Save, "OnClick")
+        Dim Closed As IXNERIX_Lease = Lease
+        Assert.Empty(Dialogs.Run(AddressOf Closed.Close))
+        Assert.True(Closed.IsDisposed)
     End Sub
 
 End Class
