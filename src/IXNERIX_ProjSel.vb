@@ -63,38 +63,39 @@ Public Class IXNERIX_ProjSel
     Private Sub Load_Info()
         Call Clr_Proj_Var()
         Sql = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & App_Path & "\PROJECTINFO.MDB;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
-        Dim Cn As New OleDbConnection(Sql)
-        Sql = "Select * From [Proj]"
-        Sql = Sql & " Where ID = ? "
-        Dim Cm As New OleDbCommand(Sql, Cn)
-        Cm.Parameters.AddWithValue("ID", Proj_ID)
-        Cn.Open()
-        Dim Re As OleDbDataReader = Cm.ExecuteReader(CommandBehavior.CloseConnection)
-        If Re.Read = True Then
-            Proj_Name = Re("P_Nm").ToString
-            P_Add = Re("P_Addr").ToString
-            P_CSZ = Re("P_CSZ").ToString
-            Own_Name = Re("O_Nm").ToString
-            Own_Rep = Re("O_Rep").ToString
-            Own_Phone = Re("O_Phone").ToString
-            Rnt_Pay = Re("Rnt_Pay")
-            Pay_Dt = Re("Pay_Dt").ToString
-            U_Ele = Re("Ele")
-            U_Gas = Re("Gas")
-            U_Wat = Re("Wat")
-            U_Trsh = Re("Trash")
-            U_Ext = Re("Exterm")
-            FHA = Re("FHA")
-            Mgr_Name = Re("Term_Reason")
-            Emerg_No = Re("Emerg_No")
-            Mgr_Add = Re("Mgr_Add")
-            Mgr_City = Re("Mgr_City")
-            Mgr_Zip = Re("Mgr_Zip")
-            Lock_1 = Re("Lock_1")
-            Lock_2 = Re("Lock_2")
-            Lock_3 = Re("Lock_3")
-        End If
-        Cn.Close()
+        Using Cn As New OleDbConnection(Sql)
+            Sql = "Select * From [Proj]"
+            Sql = Sql & " Where ID = ? "
+            Dim Cm As New OleDbCommand(Sql, Cn)
+            Cm.Parameters.AddWithValue("ID", Proj_ID)
+            Cn.Open()
+            Dim Re As OleDbDataReader = Cm.ExecuteReader(CommandBehavior.CloseConnection)
+            If Re.Read = True Then
+                Proj_Name = Re("P_Nm").ToString
+                P_Add = Re("P_Addr").ToString
+                P_CSZ = Re("P_CSZ").ToString
+                Own_Name = Re("O_Nm").ToString
+                Own_Rep = Re("O_Rep").ToString
+                Own_Phone = Re("O_Phone").ToString
+                Rnt_Pay = Re("Rnt_Pay")
+                Pay_Dt = Re("Pay_Dt").ToString
+                U_Ele = Re("Ele")
+                U_Gas = Re("Gas")
+                U_Wat = Re("Wat")
+                U_Trsh = Re("Trash")
+                U_Ext = Re("Exterm")
+                FHA = Re("FHA")
+                Mgr_Name = Re("Term_Reason")
+                Emerg_No = Re("Emerg_No")
+                Mgr_Add = Re("Mgr_Add")
+                Mgr_City = Re("Mgr_City")
+                Mgr_Zip = Re("Mgr_Zip")
+                Lock_1 = Re("Lock_1")
+                Lock_2 = Re("Lock_2")
+                Lock_3 = Re("Lock_3")
+            End If
+            Cn.Close()
+        End Using
     End Sub
 
     ''' <summary>
@@ -106,7 +107,7 @@ Public Class IXNERIX_ProjSel
         Dim x As Double = 0
         Cursor = Cursors.WaitCursor
         If ListBox1.SelectedItems.Count > 0 Then
-            x = Trim(Mid(ListBox1.Text, 98, 20))
+            x = Trim(Mid(ListBox1.Text, 99, 20))
             If x <> Proj_ID Then
                 Tnt_ID = 0
             End If
@@ -136,7 +137,7 @@ Public Class IXNERIX_ProjSel
     Private Sub Cmd_Edit_Click(sender As Object, e As EventArgs) Handles Cmd_Edit.Click
         Cursor = Cursors.WaitCursor
         If ListBox1.SelectedItems.Count > 0 Then
-            Proj_ID = Trim(Mid(ListBox1.Text, 98, 20))
+            Proj_ID = Trim(Mid(ListBox1.Text, 99, 20))
             Call Load_Info()
             IXNERIX_ProjInfo2.ShowDialog()
         Else
@@ -166,7 +167,7 @@ Public Class IXNERIX_ProjSel
         Dim x As Double = 0
         If ListBox1.Text.Trim = "" Then Return
         Cursor = Cursors.WaitCursor
-        x = Trim(Mid(ListBox1.Text, 98, 20))
+        x = Trim(Mid(ListBox1.Text, 99, 20))
         If x <> Proj_ID Then
             Tnt_ID = 0
         End If

@@ -54,6 +54,15 @@ Public Class StartTests
         Assert.Equal(1, Proj_ID)
         Assert.Equal({"Prairie View Apartments", "Prairie View Apartments", "Sampletown, KS 00000", "Sample Management Co.", "25"},
                      {Proj_Name, Lease.Lbl_Proj.Text, P_CSZ, Mgr_Name, Lock_3.ToString})
+
+        ' A city, state and zip of 46 characters fills its column up to the ID.
+        Rows("PROJECTINFO.MDB", "Update Proj Set ID = 2, P_CSZ = ?", "North Sampletown Township Junction, KS 00000-9")
+        Dialogs.Run(Sub() Dialogs.Fire(Lease.Cmd_Proj, "OnClick"),
+            Sub(F As Form)
+                DirectCast(F, IXNERIX_ProjSel).ListBox1.SelectedIndex = 0
+                DirectCast(F, IXNERIX_ProjSel).Cmd_OK.PerformClick()
+            End Sub)
+        Assert.Equal({"2", "Prairie View Apartments"}, {Proj_ID.ToString, Proj_Name})
     End Sub
 
     <Fact>
