@@ -54,7 +54,7 @@ Public Class IXNERIX_Prt
         Call Check_Rpt_To_Print()
         Call Save_Report_Data()
 
-        Call Print_Reports()
+        If Cncl = 0 Then Call Print_Reports()
 
         ' The temporary copy is removed even if saving or printing failed, since Save_Report_Data
         ' sets Rpt_MDB before it can fail.
@@ -308,9 +308,10 @@ Public Class IXNERIX_Prt
                 Sql_Conn.Close()
             End Using
         Catch ex As Exception
-            ' On any failure the user sees the message and the method returns, but the caller
-            ' still goes on to print.
+            ' On any failure the user sees the message and Cncl is set to 1, so the caller
+            ' prints nothing and charges no lease.
             Call MsgBox("Save_Report_Data " + ex.Message)
+            Cncl = 1
             Exit Sub
         End Try
     End Sub
@@ -349,6 +350,7 @@ Public Class IXNERIX_Prt
             IXNERIX_Rpt_View.CRViewer1.ReportSource = CryRpt
             IXNERIX_Rpt_View.CRViewer1.Refresh()
             IXNERIX_Rpt_View.ShowDialog()
+            CryRpt.Close()
 
             ' When Chk_RePrt is 0 the output counts as a new lease: it is saved, Lease_Cnt drops
             ' by one and the counter is stored. Any other value only shows a notice that no lease

@@ -49,12 +49,18 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub Print_refuses_an_unsaved_lease()
+    Public Sub Print_refuses_an_unsaved_lease_and_one_it_cannot_write()
         Fresh(Sets:=3)
         Saved_Lease()
         Tnt1 = "Ann Changed"
         Assert.Equal({"Information has not been saved!  Save it before printing."}, Dialogs.Run(Sub() Dialogs.Fire(Lease.Cmd_Print, "OnClick")))
         Assert.Equal(3, Lease_Cnt)
+
+        ' Nor does it print, or use a set, when the report row cannot be written.
+        Tnt1 = "Ann Head"
+        Emerg_No = Nothing
+        Assert.Equal({"IXNERIX_Prt", "Save_Report_Data Object reference not set to an instance of an object"}, Print_Lease(New List(Of String)))
+        Assert.Equal({"3", "3"}, {Lease.Lbl_Count.Text, Rows("RRHAKSSYS.MDB", "Select Lease_Cnt From Sys_Info").Rows(0)(0).ToString})
     End Sub
 
     <Fact>
