@@ -80,7 +80,7 @@ Partial Public Class IXNERIX_Lease
             Tx22.MaxLength = 10
             Tx22.ForeColor = Color.Black
             MsgBox("Member #7 - Name must be filled In!", MsgBoxStyle.Exclamation, " Entry Validation ...")
-            Tx3.Focus()
+            Tx21.Focus()
             Return
         ElseIf Tx22.Text.Trim = "" And Tnt7.Trim = "" Then
             Tx22.Text = ""
@@ -204,7 +204,7 @@ Partial Public Class IXNERIX_Lease
             Tx25.MaxLength = 10
             Tx25.ForeColor = Color.Black
             MsgBox("Member #8 - Name must be filled In!", MsgBoxStyle.Exclamation, " Entry Validation ...")
-            Tx3.Focus()
+            Tx24.Focus()
             Return
         ElseIf Tx25.Text.Trim = "" And Tnt8.Trim = "" Then
             Tx25.Text = ""

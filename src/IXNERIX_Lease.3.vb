@@ -207,12 +207,12 @@ Partial Public Class IXNERIX_Lease
             Tx39.Focus()
         ElseIf Tx39.Text.Trim <> "" And Tnt9.Trim = "" Then
             ' When a date is typed for an empty name, the date is discarded before the message is
-            ' shown, and focus is sent to Tx3.
+            ' shown, and focus is sent to the name box, Tx38.
             Tx39.Text = ""
             Tx39.MaxLength = 10
             Tx39.ForeColor = Color.Black
             MsgBox("Member #8 - Name must be filled In!", MsgBoxStyle.Exclamation, " Entry Validation ...")
-            Tx3.Focus()
+            Tx38.Focus()
         ElseIf Tx39.Text.Trim = "" And Tnt9.Trim = "" Then
             ' When both fields are empty, the row is simply unused. MaxLength returns to 10 so the
             ' box matches its slashed display width.
@@ -331,7 +331,7 @@ Partial Public Class IXNERIX_Lease
             Tx42.MaxLength = 10
             Tx42.ForeColor = Color.Black
             MsgBox("Member #9 - Name must be filled In!", MsgBoxStyle.Exclamation, " Entry Validation ...")
-            Tx3.Focus()
+            Tx41.Focus()
         ElseIf Tx42.Text.Trim = "" And Tnt10.Trim = "" Then
             Tx42.Text = ""
             Tx42.MaxLength = 10

@@ -61,7 +61,7 @@ Public Class IXNERIX_TntSel
                 Delete_Entry()
                 ' Reloads the list from the database so the deleted tenant no longer appears.
                 Set_Screen()
-                MsgBox("Tenant has been Successfully Deleted!", vbInformation, " Tenant Selection ...")
+                If Cncl = 0 Then MsgBox("Tenant has been Successfully Deleted!", vbInformation, " Tenant Selection ...")
                 Me.Cursor = Cursors.Default
             End If
         Else
@@ -72,7 +72,7 @@ Public Class IXNERIX_TntSel
 
     ''' <summary>
     ''' Loads the selected tenant into the shared fields, calls Fill__Main_Screen and closes; the
-    ''' dialog stays open only when no row is selected.
+    ''' dialog stays open when no row is selected or the row cannot be loaded.
     ''' </summary>
     Private Sub Cmd_OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmd_OK.Click
         Me.Cursor = Cursors.WaitCursor
@@ -82,10 +82,12 @@ Public Class IXNERIX_TntSel
             Tnt_ID = Trim(Mid(ListBox1.Text, 58, 15))
             Load_Tnt()
             ' Runs only after Load_Tnt has copied the row into the shared fields.
-            Fill__Main_Screen()
-            '--- Fill Screen
-            Me.Cursor = Cursors.Default
-            Me.Close()
+            If Cncl = 0 Then
+                Fill__Main_Screen()
+                '--- Fill Screen
+                Me.Cursor = Cursors.Default
+                Me.Close()
+            End If
         Else
             MsgBox("Tenant has not been selected!", vbInformation, " Tenant Selection ...")
         End If
@@ -111,6 +113,10 @@ Public Class IXNERIX_TntSel
         End If
         Tnt_ID = Trim(Mid(ListBox1.Text, 58, 15))
         Load_Tnt()
+        If Cncl = 1 Then
+            Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
         Fill__Main_Screen()
         '--- Fill Screen
         Me.Cursor = Cursors.Default
@@ -122,7 +128,6 @@ Public Class IXNERIX_TntSel
     ''' header labels.
     ''' </summary>
     Private Sub Set_Screen()
-        Dim MyConnection As OleDbConnection
         Dim MyCommand As OleDbCommand
         Dim MyReader As OleDbDataReader
         Dim Sql As String
@@ -141,42 +146,43 @@ Public Class IXNERIX_TntSel
             ' The database file sits in the application folder and is opened through Jet OLE DB
             ' with a database password; Load_Tnt and Delete_Entry build the same connection
             ' string.
-            MyConnection = New OleDbConnection(Sql)
-            '--- 
-            Sql = "Select * From [Tnt_Info] "
-            Sql &= "Where Proj_ID = ? "
-            '--- 
-            Sql &= "Order by Unit_No ASC "
-            '--- 
-            MyCommand = New OleDbCommand(Sql, MyConnection)
-            ' OleDb binds ? placeholders by position, not by name, so the order of AddWithValue
-            ' calls must match the order of the ? marks in the SQL.
-            MyCommand.Parameters.AddWithValue("@Proj_ID", Proj_ID)
-            MyConnection.Open()
-            ' CloseConnection ties the connection to the reader; the explicit Close after the loop
-            ' also ends it.
-            MyReader = MyCommand.ExecuteReader(CommandBehavior.CloseConnection)
-            While MyReader.Read
-                C_Tnt_ID = MyReader("Tnt_ID")
-                C_Unit_No = MyReader("Unit_No").ToString
-                C_Tnt_Name = MyReader("Tnt1").ToString
-                C_Lease_Date = CType(MyReader("Lease_Eff"), String)
-                ' Lease_Eff is split 2/2/4 as an eight-character string, so 12345678 becomes
-                ' 12/34/5678. A shorter value gives shorter pieces, and the padding below still
-                ' fills the column to 15.
-                C_Lease_Date = Mid(C_Lease_Date, 1, 2) & "/" & Mid(C_Lease_Date, 3, 2) & "/" & Mid(C_Lease_Date, 5, 4)
-                '---
-                C_Unit_No = Mid(C_Unit_No & Dum_Str, 1, 12)
-                ' Names over 31 characters are cut so the date and ID columns keep their offsets.
-                C_Tnt_Name = Mid(C_Tnt_Name & Dum_Str, 1, 31)
-                C_Lease_Date = Mid(C_Lease_Date & Dum_Str, 1, 15)
-                ' Only the first 14 characters of this field are recovered by the code that reads
-                ' IDs back from the row text.
-                C_Tnt_ID = Mid(C_Tnt_ID & Dum_Str, 1, 20)
-                '---
-                ListBox1.Items.Add((C_Unit_No) & (C_Tnt_Name) & (C_Lease_Date) & (C_Tnt_ID))
-            End While
-            MyConnection.Close()
+            Using MyConnection As New OleDbConnection(Sql)
+                '--- 
+                Sql = "Select * From [Tnt_Info] "
+                Sql &= "Where Proj_ID = ? "
+                '--- 
+                Sql &= "Order by Unit_No ASC "
+                '--- 
+                MyCommand = New OleDbCommand(Sql, MyConnection)
+                ' OleDb binds ? placeholders by position, not by name, so the order of AddWithValue
+                ' calls must match the order of the ? marks in the SQL.
+                MyCommand.Parameters.AddWithValue("@Proj_ID", Proj_ID)
+                MyConnection.Open()
+                ' CloseConnection ties the connection to the reader; the explicit Close after the loop
+                ' also ends it.
+                MyReader = MyCommand.ExecuteReader(CommandBehavior.CloseConnection)
+                While MyReader.Read
+                    C_Tnt_ID = MyReader("Tnt_ID")
+                    C_Unit_No = MyReader("Unit_No").ToString
+                    C_Tnt_Name = MyReader("Tnt1").ToString
+                    C_Lease_Date = MyReader("Lease_Eff").ToString
+                    ' Lease_Eff is split 2/2/4 as an eight-character string, so 12345678 becomes
+                    ' 12/34/5678. A shorter value gives shorter pieces, and the padding below still
+                    ' fills the column to 15.
+                    C_Lease_Date = Mid(C_Lease_Date, 1, 2) & "/" & Mid(C_Lease_Date, 3, 2) & "/" & Mid(C_Lease_Date, 5, 4)
+                    '---
+                    C_Unit_No = Mid(C_Unit_No & Dum_Str, 1, 12)
+                    ' Names over 31 characters are cut so the date and ID columns keep their offsets.
+                    C_Tnt_Name = Mid(C_Tnt_Name & Dum_Str, 1, 31)
+                    C_Lease_Date = Mid(C_Lease_Date & Dum_Str, 1, 15)
+                    ' Only the first 14 characters of this field are recovered by the code that reads
+                    ' IDs back from the row text.
+                    C_Tnt_ID = Mid(C_Tnt_ID & Dum_Str, 1, 20)
+                    '---
+                    ListBox1.Items.Add((C_Unit_No) & (C_Tnt_Name) & (C_Lease_Date) & (C_Tnt_ID))
+                End While
+                MyConnection.Close()
+            End Using
         Catch ex As Exception
             ' Any failure while opening, reading or converting shows its message and leaves only
             ' the rows added before it.
@@ -185,150 +191,152 @@ Public Class IXNERIX_TntSel
     End Sub
     ''' <summary>
     ''' Reads the one Tnt_Info row matching both Proj_ID and Tnt_ID into the shared lease and
-    ''' household fields, then copies them into the T_ fields.
+    ''' household fields, then copies them into the T_ fields. A failure is shown and sets Cncl to 1.
     ''' </summary>
     Private Sub Load_Tnt()
-        Dim MyConnection As OleDbConnection
         Dim MyCommand As OleDbCommand
         Dim MyReader As OleDbDataReader
         Dim Sql As String
+        Cncl = 0
         Try
             '--- 
             ListBox1.Items.Clear()
             '--- 
             Sql = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & App_Path & "\RRHAKSTNTINFO.MDB;Jet OLEDB:Database Password=<db-password>;"
-            MyConnection = New OleDbConnection(Sql)
-            '--- 
-            Sql = "Select * From [Tnt_Info] "
-            Sql &= "Where Proj_ID = ? "
-            Sql &= "And Tnt_ID = ? "
-            MyCommand = New OleDbCommand(Sql, MyConnection)
-            MyCommand.Parameters.AddWithValue("@Proj_ID", Proj_ID)
-            ' This is the second ? in the SQL, so it must be added after Proj_ID.
-            MyCommand.Parameters.AddWithValue("@Tnt_ID", Tnt_ID)
-            MyConnection.Open()
-            MyReader = MyCommand.ExecuteReader(CommandBehavior.CloseConnection)
-            ' When no row matches, nothing is assigned and the shared fields keep their earlier
-            ' values.
-            If MyReader.Read Then
-                ' ToString turns DBNull into an empty string, so empty text columns load as "".
-                Unit_No = MyReader("Unit_No").ToString
-                Unit_Add = MyReader("Unit_Add").ToString
-                Unit_City = MyReader("Unit_City").ToString.Trim
-                Unit_Zip = MyReader("Unit_Zip").ToString.Trim
-                Tnt1 = MyReader("Tnt1").ToString
-                ' Val takes the leading number from the value's text, so text that does not begin
-                ' with a number loads as 0.
-                Tnt1A = Val(MyReader("Tnt1A"))
-                Tnt1_BD = MyReader("Tnt1_BD").ToString
-                Tnt1_RHead = MyReader("Tnt1_RHead").ToString
-                Tnt2 = MyReader("Tnt2").ToString
-                Tnt2A = Val(MyReader("Tnt2A"))
-                Tnt2_BD = MyReader("Tnt2_BD").ToString
-                Tnt2_RHead = MyReader("Tnt2_RHead").ToString
-                Tnt3 = MyReader("Tnt3").ToString
-                Tnt3A = Val(MyReader("Tnt3A"))
-                Tnt3_BD = MyReader("Tnt3_BD").ToString
-                Tnt3_RHead = MyReader("Tnt3_RHead").ToString
-                Tnt4 = MyReader("Tnt4").ToString
-                Tnt4A = Val(MyReader("Tnt4A"))
-                Tnt4_BD = MyReader("Tnt4_BD").ToString
-                Tnt4_RHead = MyReader("Tnt4_RHead").ToString
-                Tnt5 = MyReader("Tnt5").ToString
-                Tnt5A = Val(MyReader("Tnt5A"))
-                Tnt5_BD = MyReader("Tnt5_BD").ToString
-                Tnt5_RHead = MyReader("Tnt5_RHead").ToString
-                Tnt6 = MyReader("Tnt6").ToString
-                Tnt6A = Val(MyReader("Tnt6A"))
-                Tnt6_BD = MyReader("Tnt6_BD").ToString
-                Tnt6_RHead = MyReader("Tnt6_RHead").ToString
-                Tnt7 = MyReader("Tnt7").ToString
-                Tnt7A = Val(MyReader("Tnt7A"))
-                Tnt7_BD = MyReader("Tnt7_BD").ToString
-                Tnt7_RHead = MyReader("Tnt7_RHead").ToString
-                Tnt8 = MyReader("Tnt8").ToString
-                Tnt8A = Val(MyReader("Tnt8A"))
-                Tnt8_BD = MyReader("Tnt8_BD").ToString
-                Tnt8_RHead = MyReader("Tnt8_RHead").ToString
-                Tnt9 = MyReader("Tnt9").ToString
-                Tnt9A = Val(MyReader("Tnt9A"))
-                Tnt9_BD = MyReader("Tnt9_BD").ToString
-                Tnt9_RHead = MyReader("Tnt9_RHead").ToString
-                Tnt10 = MyReader("Tnt10").ToString
-                Tnt10A = Val(MyReader("Tnt10A"))
-                Tnt10_BD = MyReader("Tnt10_BD").ToString
-                Tnt10_RHead = MyReader("Tnt10_RHead").ToString
-                Entr_Dt = MyReader("Lease_Enter_Dt").ToString
-                Eff_Dt = MyReader("Lease_Eff").ToString
-                End_Dt = MyReader("Lease_End").ToString
-                GMC = Val(MyReader("GMC"))
-                Tnt_Rnt = Val(MyReader("TMR"))
-                Utl_Ref = Val(MyReader("UR"))
-                Sec_Dep = Val(MyReader("SD"))
-                Pro_Rate = Val(MyReader("PR"))
-                Bas = Val(MyReader("Bas"))
-                Mkt = Val(MyReader("Note_Rate"))
-                Utl = Val(MyReader("UA"))
-                '--- Set Previous Fields
-                T_Unit_No = Unit_No
-                T_Unit_Add = Unit_Add
-                T_Unit_City = Unit_City
-                T_Unit_Zip = Unit_Zip
-                T_Entr_Dt = Entr_Dt
-                T_Eff_Dt = Eff_Dt
-                T_End_Dt = End_Dt
-                T_Tnt1 = Tnt1
-                T_Tnt2 = Tnt2
-                T_Tnt3 = Tnt3
-                T_Tnt4 = Tnt4
-                T_Tnt5 = Tnt5
-                T_Tnt6 = Tnt6
-                T_Tnt7 = Tnt7
-                T_Tnt8 = Tnt8
-                T_Tnt9 = Tnt9
-                T_Tnt10 = Tnt10
-                T_Tnt1A = Tnt1A
-                T_Tnt2A = Tnt2A
-                T_Tnt3A = Tnt3A
-                T_Tnt4A = Tnt4A
-                T_Tnt5A = Tnt5A
-                T_Tnt6A = Tnt6A
-                T_Tnt7A = Tnt7A
-                T_Tnt8A = Tnt8A
-                T_Tnt9A = Tnt9A
-                T_Tnt10A = Tnt10A
-                T_Tnt1_BD = Tnt1_BD
-                T_Tnt2_BD = Tnt2_BD
-                T_Tnt3_BD = Tnt3_BD
-                T_Tnt4_BD = Tnt4_BD
-                T_Tnt5_BD = Tnt5_BD
-                T_Tnt6_BD = Tnt6_BD
-                T_Tnt7_BD = Tnt7_BD
-                T_Tnt8_BD = Tnt8_BD
-                T_Tnt9_BD = Tnt9_BD
-                T_Tnt10_BD = Tnt10_BD
-                T_Tnt1_RHead = Tnt1_RHead
-                T_Tnt2_RHead = Tnt2_RHead
-                T_Tnt3_RHead = Tnt3_RHead
-                T_Tnt4_RHead = Tnt4_RHead
-                T_Tnt5_RHead = Tnt5_RHead
-                T_Tnt6_RHead = Tnt6_RHead
-                T_Tnt7_RHead = Tnt7_RHead
-                T_Tnt8_RHead = Tnt8_RHead
-                T_Tnt9_RHead = Tnt9_RHead
-                T_Tnt10_RHead = Tnt10_RHead
-                T_GMC = GMC
-                T_Tnt_Rnt = Tnt_Rnt
-                T_Utl_Ref = Utl_Ref
-                T_Sec_Dep = Sec_Dep
-                T_Bas = Bas
-                T_Mkt = Mkt
-                T_Utl = Utl
-            End If
-            ' Closing the connection here also ends the reader, through CloseConnection.
-            MyConnection.Close()
+            Using MyConnection As New OleDbConnection(Sql)
+                '--- 
+                Sql = "Select * From [Tnt_Info] "
+                Sql &= "Where Proj_ID = ? "
+                Sql &= "And Tnt_ID = ? "
+                MyCommand = New OleDbCommand(Sql, MyConnection)
+                MyCommand.Parameters.AddWithValue("@Proj_ID", Proj_ID)
+                ' This is the second ? in the SQL, so it must be added after Proj_ID.
+                MyCommand.Parameters.AddWithValue("@Tnt_ID", Tnt_ID)
+                MyConnection.Open()
+                MyReader = MyCommand.ExecuteReader(CommandBehavior.CloseConnection)
+                ' When no row matches, nothing is assigned and the shared fields keep their earlier
+                ' values.
+                If MyReader.Read Then
+                    ' ToString turns DBNull into an empty string, so empty text columns load as "".
+                    Unit_No = MyReader("Unit_No").ToString
+                    Unit_Add = MyReader("Unit_Add").ToString
+                    Unit_City = MyReader("Unit_City").ToString.Trim
+                    Unit_Zip = MyReader("Unit_Zip").ToString.Trim
+                    Tnt1 = MyReader("Tnt1").ToString
+                    ' Val takes the leading number from the value's text, so text that does not begin
+                    ' with a number loads as 0.
+                    Tnt1A = Val(MyReader("Tnt1A"))
+                    Tnt1_BD = MyReader("Tnt1_BD").ToString
+                    Tnt1_RHead = MyReader("Tnt1_RHead").ToString
+                    Tnt2 = MyReader("Tnt2").ToString
+                    Tnt2A = Val(MyReader("Tnt2A"))
+                    Tnt2_BD = MyReader("Tnt2_BD").ToString
+                    Tnt2_RHead = MyReader("Tnt2_RHead").ToString
+                    Tnt3 = MyReader("Tnt3").ToString
+                    Tnt3A = Val(MyReader("Tnt3A"))
+                    Tnt3_BD = MyReader("Tnt3_BD").ToString
+                    Tnt3_RHead = MyReader("Tnt3_RHead").ToString
+                    Tnt4 = MyReader("Tnt4").ToString
+                    Tnt4A = Val(MyReader("Tnt4A"))
+                    Tnt4_BD = MyReader("Tnt4_BD").ToString
+                    Tnt4_RHead = MyReader("Tnt4_RHead").ToString
+                    Tnt5 = MyReader("Tnt5").ToString
+                    Tnt5A = Val(MyReader("Tnt5A"))
+                    Tnt5_BD = MyReader("Tnt5_BD").ToString
+                    Tnt5_RHead = MyReader("Tnt5_RHead").ToString
+                    Tnt6 = MyReader("Tnt6").ToString
+                    Tnt6A = Val(MyReader("Tnt6A"))
+                    Tnt6_BD = MyReader("Tnt6_BD").ToString
+                    Tnt6_RHead = MyReader("Tnt6_RHead").ToString
+                    Tnt7 = MyReader("Tnt7").ToString
+                    Tnt7A = Val(MyReader("Tnt7A"))
+                    Tnt7_BD = MyReader("Tnt7_BD").ToString
+                    Tnt7_RHead = MyReader("Tnt7_RHead").ToString
+                    Tnt8 = MyReader("Tnt8").ToString
+                    Tnt8A = Val(MyReader("Tnt8A"))
+                    Tnt8_BD = MyReader("Tnt8_BD").ToString
+                    Tnt8_RHead = MyReader("Tnt8_RHead").ToString
+                    Tnt9 = MyReader("Tnt9").ToString
+                    Tnt9A = Val(MyReader("Tnt9A"))
+                    Tnt9_BD = MyReader("Tnt9_BD").ToString
+                    Tnt9_RHead = MyReader("Tnt9_RHead").ToString
+                    Tnt10 = MyReader("Tnt10").ToString
+                    Tnt10A = Val(MyReader("Tnt10A"))
+                    Tnt10_BD = MyReader("Tnt10_BD").ToString
+                    Tnt10_RHead = MyReader("Tnt10_RHead").ToString
+                    Entr_Dt = MyReader("Lease_Enter_Dt").ToString
+                    Eff_Dt = MyReader("Lease_Eff").ToString
+                    End_Dt = MyReader("Lease_End").ToString
+                    GMC = Val(MyReader("GMC"))
+                    Tnt_Rnt = Val(MyReader("TMR"))
+                    Utl_Ref = Val(MyReader("UR"))
+                    Sec_Dep = Val(MyReader("SD"))
+                    Pro_Rate = Val(MyReader("PR"))
+                    Bas = Val(MyReader("Bas"))
+                    Mkt = Val(MyReader("Note_Rate"))
+                    Utl = Val(MyReader("UA"))
+                    '--- Set Previous Fields
+                    T_Unit_No = Unit_No
+                    T_Unit_Add = Unit_Add
+                    T_Unit_City = Unit_City
+                    T_Unit_Zip = Unit_Zip
+                    T_Entr_Dt = Entr_Dt
+                    T_Eff_Dt = Eff_Dt
+                    T_End_Dt = End_Dt
+                    T_Tnt1 = Tnt1
+                    T_Tnt2 = Tnt2
+                    T_Tnt3 = Tnt3
+                    T_Tnt4 = Tnt4
+                    T_Tnt5 = Tnt5
+                    T_Tnt6 = Tnt6
+                    T_Tnt7 = Tnt7
+                    T_Tnt8 = Tnt8
+                    T_Tnt9 = Tnt9
+                    T_Tnt10 = Tnt10
+                    T_Tnt1A = Tnt1A
+                    T_Tnt2A = Tnt2A
+                    T_Tnt3A = Tnt3A
+                    T_Tnt4A = Tnt4A
+                    T_Tnt5A = Tnt5A
+                    T_Tnt6A = Tnt6A
+                    T_Tnt7A = Tnt7A
+                    T_Tnt8A = Tnt8A
+                    T_Tnt9A = Tnt9A
+                    T_Tnt10A = Tnt10A
+                    T_Tnt1_BD = Tnt1_BD
+                    T_Tnt2_BD = Tnt2_BD
+                    T_Tnt3_BD = Tnt3_BD
+                    T_Tnt4_BD = Tnt4_BD
+                    T_Tnt5_BD = Tnt5_BD
+                    T_Tnt6_BD = Tnt6_BD
+                    T_Tnt7_BD = Tnt7_BD
+                    T_Tnt8_BD = Tnt8_BD
+                    T_Tnt9_BD = Tnt9_BD
+                    T_Tnt10_BD = Tnt10_BD
+                    T_Tnt1_RHead = Tnt1_RHead
+                    T_Tnt2_RHead = Tnt2_RHead
+                    T_Tnt3_RHead = Tnt3_RHead
+                    T_Tnt4_RHead = Tnt4_RHead
+                    T_Tnt5_RHead = Tnt5_RHead
+                    T_Tnt6_RHead = Tnt6_RHead
+                    T_Tnt7_RHead = Tnt7_RHead
+                    T_Tnt8_RHead = Tnt8_RHead
+                    T_Tnt9_RHead = Tnt9_RHead
+                    T_Tnt10_RHead = Tnt10_RHead
+                    T_GMC = GMC
+                    T_Tnt_Rnt = Tnt_Rnt
+                    T_Utl_Ref = Utl_Ref
+                    T_Sec_Dep = Sec_Dep
+                    T_Bas = Bas
+                    T_Mkt = Mkt
+                    T_Utl = Utl
+                End If
+                ' Closing the connection here also ends the reader, through CloseConnection.
+                MyConnection.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
+            Cncl = 1
         End Try
     End Sub
     ''' <summary>
@@ -336,6 +344,7 @@ Public Class IXNERIX_TntSel
     ''' marks it deleted and lets the adapter send the DELETE.
     ''' </summary>
     Private Sub Delete_Entry()
+        Cncl = 0
         Try
             '--- Open the connection with the MDB (using Ole)
             Dim sConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & App_Path & "\RRHAKSTNTINFO.MDB;Jet OLEDB:Database Password=<db-password>;"
@@ -372,8 +381,9 @@ Public Class IXNERIX_TntSel
                 cnt.Close()
             End Using
         Catch ex As Exception
-            ' Database errors are reported by message only.
+            ' Database errors are reported by message, and Cncl = 1 tells the caller.
             MsgBox(ex.Message)
+            Cncl = 1
         End Try
     End Sub
 End Class

@@ -177,8 +177,7 @@ Module IXNERIX_Var
         Tnt1_BD = "" : Tnt2_BD = "" : Tnt3_BD = "" : Tnt4_BD = "" : Tnt5_BD = "" : Tnt6_BD = "" : Tnt7_BD = "" : Tnt8_BD = "" : Tnt9_BD = "" : Tnt10_BD = ""
         Tnt1_RHead = "HEAD" : Tnt2_RHead = "" : Tnt3_RHead = "" : Tnt4_RHead = "" : Tnt5_RHead = "" : Tnt6_RHead = "" : Tnt7_RHead = "" : Tnt8_RHead = "" : Tnt9_RHead = "" : Tnt10_RHead = ""
         GMC = 0 : Tnt_Rnt = 0 : Utl_Ref = 0 : Sec_Dep = 0 : Pro_Rate = 0 : Bas = 0 : Mkt = 0 : Utl = 0
-        ' T_Unit_City and T_Unit_Zip are not cleared here, so they keep their last values.
-        T_Unit_No = "" : T_Unit_Add = "" : T_Entr_Dt = "" : T_Eff_Dt = "" : T_End_Dt = ""
+        T_Unit_No = "" : T_Unit_Add = "" : T_Unit_City = "" : T_Unit_Zip = "" : T_Entr_Dt = "" : T_Eff_Dt = "" : T_End_Dt = ""
         T_Tnt1 = "" : T_Tnt2 = "" : T_Tnt3 = "" : T_Tnt4 = "" : T_Tnt5 = "" : T_Tnt6 = "" : T_Tnt7 = "" : T_Tnt8 = "" : T_Tnt9 = "" : T_Tnt10 = ""
         T_Tnt1A = 1 : T_Tnt2A = 0 : T_Tnt3A = 0 : T_Tnt4A = 0 : T_Tnt5A = 0 : T_Tnt6A = 0 : T_Tnt7A = 0 : T_Tnt8A = 0 : T_Tnt9A = 0 : T_Tnt10A = 0
         T_Tnt1_BD = "" : T_Tnt2_BD = "" : T_Tnt3_BD = "" : T_Tnt4_BD = "" : T_Tnt5_BD = "" : T_Tnt6_BD = "" : T_Tnt7_BD = "" : T_Tnt8_BD = "" : T_Tnt9_BD = "" : T_Tnt10_BD = ""

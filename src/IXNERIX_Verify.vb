@@ -203,51 +203,52 @@ Module IXNERIX_Verify
             ' Sql is assigned here, first with the connection string and then with the query text.
             Sql = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & App_Path & "\PROJECTINFO.MDB" & ";" & "Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
 
-            Dim Proj_Conn As New OleDbConnection(Sql)
+            Using Proj_Conn As New OleDbConnection(Sql)
 
-            Sql = "Select * From [Proj]"
-            ' Proj_ID must be set before this call. Its value is placed directly into the query
-            ' text rather than passed as a parameter.
-            Sql = Sql & "Where ID = " & Proj_ID & " "
-            Dim comm As New OleDbCommand(Sql, Proj_Conn)
-            Proj_Conn.Open()
+                Sql = "Select * From [Proj]"
+                ' Proj_ID must be set before this call. Its value is placed directly into the query
+                ' text rather than passed as a parameter.
+                Sql = Sql & "Where ID = " & Proj_ID & " "
+                Dim comm As New OleDbCommand(Sql, Proj_Conn)
+                Proj_Conn.Open()
 
-            ' Closing the reader, or the connection at the end, releases both because of
-            ' CommandBehavior.CloseConnection.
-            Dim rds As OleDbDataReader = comm.ExecuteReader(CommandBehavior.CloseConnection)
+                ' Closing the reader, or the connection at the end, releases both because of
+                ' CommandBehavior.CloseConnection.
+                Dim rds As OleDbDataReader = comm.ExecuteReader(CommandBehavior.CloseConnection)
 
-            ' When no project matches Proj_ID, no assignment runs and every project variable keeps
-            ' its previous value; no message is shown.
-            If rds.Read Then
+                ' When no project matches Proj_ID, no assignment runs and every project variable keeps
+                ' its previous value; no message is shown.
+                If rds.Read Then
 
-                ' The first four fields use ToString, which maps a DBNull to an empty string. The
-                ' remaining fields are assigned straight from the reader without that conversion.
-                Proj_Name = rds.Item("P_Nm").ToString
-                P_Add = rds.Item("P_Addr").ToString
-                P_CSZ = rds.Item("P_CSZ").ToString
-                Own_Name = rds.Item("O_Nm").ToString
-                Own_Rep = rds.Item("O_Rep")
-                Own_Phone = rds.Item("O_Phone")
-                Rnt_Pay = rds.Item("Rnt_Pay")
-                Pay_Dt = rds.Item("Pay_Dt")
-                U_Ele = rds.Item("Ele")
-                U_Wat = rds.Item("Wat")
-                U_Gas = rds.Item("Gas")
-                U_Trsh = rds.Item("Trash")
-                U_Ext = rds.Item("Exterm")
-                FHA = rds.Item("FHA")
-                Mgr_Name = rds.Item("Term_Reason")
-                Emerg_No = rds.Item("Emerg_No")
-                Mgr_Add = rds.Item("Mgr_Add")
-                Mgr_City = rds.Item("Mgr_City")
-                Mgr_Zip = rds.Item("Mgr_Zip")
-                Lock_1 = rds.Item("Lock_1")
-                Lock_2 = rds.Item("Lock_2")
-                Lock_3 = rds.Item("Lock_3")
+                    ' The first four fields use ToString, which maps a DBNull to an empty string. The
+                    ' remaining fields are assigned straight from the reader without that conversion.
+                    Proj_Name = rds.Item("P_Nm").ToString
+                    P_Add = rds.Item("P_Addr").ToString
+                    P_CSZ = rds.Item("P_CSZ").ToString
+                    Own_Name = rds.Item("O_Nm").ToString
+                    Own_Rep = rds.Item("O_Rep")
+                    Own_Phone = rds.Item("O_Phone")
+                    Rnt_Pay = rds.Item("Rnt_Pay")
+                    Pay_Dt = rds.Item("Pay_Dt")
+                    U_Ele = rds.Item("Ele")
+                    U_Wat = rds.Item("Wat")
+                    U_Gas = rds.Item("Gas")
+                    U_Trsh = rds.Item("Trash")
+                    U_Ext = rds.Item("Exterm")
+                    FHA = rds.Item("FHA")
+                    Mgr_Name = rds.Item("Term_Reason")
+                    Emerg_No = rds.Item("Emerg_No")
+                    Mgr_Add = rds.Item("Mgr_Add")
+                    Mgr_City = rds.Item("Mgr_City")
+                    Mgr_Zip = rds.Item("Mgr_Zip")
+                    Lock_1 = rds.Item("Lock_1")
+                    Lock_2 = rds.Item("Lock_2")
+                    Lock_3 = rds.Item("Lock_3")
 
-            End If
+                End If
 
-            Proj_Conn.Close()
+                Proj_Conn.Close()
+            End Using
         Catch ex As Exception
             ' Any exception, including one raised while assigning a field, is shown and swallowed.
             ' Fields assigned before the failing one keep their new values, and the fields after
@@ -564,12 +565,14 @@ Module IXNERIX_Verify
         Dim A_Tnt(10) As String
         Dim A_Tnt_BD(10) As String
         Dim A_Tnt_RHead(10) As String
+        Dim A_Tnt_A(10) As Integer
 
         ' The NA arrays hold the packed result; they are kept apart from the A arrays so reading a
         ' source slot is never affected by a write into a lower target slot.
         Dim NA_Tnt(10) As String
         Dim NA_Tnt_BD(10) As String
         Dim NA_Tnt_RHead(10) As String
+        Dim NA_Tnt_A(10) As Integer
 
         ' NXT is the next free target slot. It starts at 1 and rises only when a named member is
         ' copied.
@@ -581,42 +584,52 @@ Module IXNERIX_Verify
         A_Tnt(1) = Tnt1.Trim
         A_Tnt_BD(1) = Tnt1_BD.Trim
         A_Tnt_RHead(1) = Tnt1_RHead.Trim
+        A_Tnt_A(1) = Tnt1A
 
         A_Tnt(2) = Tnt2.Trim
         A_Tnt_BD(2) = Tnt2_BD.Trim
         A_Tnt_RHead(2) = Tnt2_RHead.Trim
+        A_Tnt_A(2) = Tnt2A
 
         A_Tnt(3) = Tnt3.Trim
         A_Tnt_BD(3) = Tnt3_BD.Trim
         A_Tnt_RHead(3) = Tnt3_RHead.Trim
+        A_Tnt_A(3) = Tnt3A
 
         A_Tnt(4) = Tnt4.Trim
         A_Tnt_BD(4) = Tnt4_BD.Trim
         A_Tnt_RHead(4) = Tnt4_RHead.Trim
+        A_Tnt_A(4) = Tnt4A
 
         A_Tnt(5) = Tnt5.Trim
         A_Tnt_BD(5) = Tnt5_BD.Trim
         A_Tnt_RHead(5) = Tnt5_RHead.Trim
+        A_Tnt_A(5) = Tnt5A
 
         A_Tnt(6) = Tnt6.Trim
         A_Tnt_BD(6) = Tnt6_BD.Trim
         A_Tnt_RHead(6) = Tnt6_RHead.Trim
+        A_Tnt_A(6) = Tnt6A
 
         A_Tnt(7) = Tnt7.Trim
         A_Tnt_BD(7) = Tnt7_BD.Trim
         A_Tnt_RHead(7) = Tnt7_RHead.Trim
+        A_Tnt_A(7) = Tnt7A
 
         A_Tnt(8) = Tnt8.Trim
         A_Tnt_BD(8) = Tnt8_BD.Trim
         A_Tnt_RHead(8) = Tnt8_RHead.Trim
+        A_Tnt_A(8) = Tnt8A
 
         A_Tnt(9) = Tnt9.Trim
         A_Tnt_BD(9) = Tnt9_BD.Trim
         A_Tnt_RHead(9) = Tnt9_RHead.Trim
+        A_Tnt_A(9) = Tnt9A
 
         A_Tnt(10) = Tnt10.Trim
         A_Tnt_BD(10) = Tnt10_BD.Trim
         A_Tnt_RHead(10) = Tnt10_RHead.Trim
+        A_Tnt_A(10) = Tnt10A
 
         '*********** Order Tenant information *************
 
@@ -627,6 +640,7 @@ Module IXNERIX_Verify
             NA_Tnt(OS) = ""
             NA_Tnt_BD(OS) = ""
             NA_Tnt_RHead(OS) = ""
+            NA_Tnt_A(OS) = 0
 
             ' A member with a blank name is skipped together with its details. Varify_Info has
             ' already blanked the details of such members before this sub runs.
@@ -637,6 +651,7 @@ Module IXNERIX_Verify
                 NA_Tnt(NXT) = A_Tnt(OS)
                 NA_Tnt_BD(NXT) = A_Tnt_BD(OS)
                 NA_Tnt_RHead(NXT) = A_Tnt_RHead(OS)
+                NA_Tnt_A(NXT) = A_Tnt_A(OS)
                 NXT = NXT + 1
             End If
         Next
@@ -649,42 +664,52 @@ Module IXNERIX_Verify
         ' requires it, so the head tenant stays in slot 1.
         Tnt1_BD = NA_Tnt_BD(1).Trim
         Tnt1_RHead = NA_Tnt_RHead(1).Trim
+        Tnt1A = NA_Tnt_A(1)
 
         Tnt2 = NA_Tnt(2).Trim
         Tnt2_BD = NA_Tnt_BD(2).Trim
         Tnt2_RHead = NA_Tnt_RHead(2).Trim
+        Tnt2A = NA_Tnt_A(2)
 
         Tnt3 = NA_Tnt(3).Trim
         Tnt3_BD = NA_Tnt_BD(3).Trim
         Tnt3_RHead = NA_Tnt_RHead(3).Trim
+        Tnt3A = NA_Tnt_A(3)
 
         Tnt4 = NA_Tnt(4).Trim
         Tnt4_BD = NA_Tnt_BD(4).Trim
         Tnt4_RHead = NA_Tnt_RHead(4).Trim
+        Tnt4A = NA_Tnt_A(4)
 
         Tnt5 = NA_Tnt(5).Trim
         Tnt5_BD = NA_Tnt_BD(5).Trim
         Tnt5_RHead = NA_Tnt_RHead(5).Trim
+        Tnt5A = NA_Tnt_A(5)
 
         Tnt6 = NA_Tnt(6).Trim
         Tnt6_BD = NA_Tnt_BD(6).Trim
         Tnt6_RHead = NA_Tnt_RHead(6).Trim
+        Tnt6A = NA_Tnt_A(6)
 
         Tnt7 = NA_Tnt(7).Trim
         Tnt7_BD = NA_Tnt_BD(7).Trim
         Tnt7_RHead = NA_Tnt_RHead(7).Trim
+        Tnt7A = NA_Tnt_A(7)
 
         Tnt8 = NA_Tnt(8).Trim
         Tnt8_BD = NA_Tnt_BD(8).Trim
         Tnt8_RHead = NA_Tnt_RHead(8).Trim
+        Tnt8A = NA_Tnt_A(8)
 
         Tnt9 = NA_Tnt(9).Trim
         Tnt9_BD = NA_Tnt_BD(9).Trim
         Tnt9_RHead = NA_Tnt_RHead(9).Trim
+        Tnt9A = NA_Tnt_A(9)
 
         Tnt10 = NA_Tnt(10).Trim
         Tnt10_BD = NA_Tnt_BD(10).Trim
         Tnt10_RHead = NA_Tnt_RHead(10).Trim
+        Tnt10A = NA_Tnt_A(10)
 
     End Sub
 
@@ -1446,8 +1471,9 @@ Module IXNERIX_Verify
             End Using
 
         Catch ex As Exception
-            ' On failure only a message is shown. Cncl was reset at the start and stays 0.
+            ' On failure a message is shown and Cncl is set to 1.
             MsgBox(ex.Message)
+            Cncl = 1
 
         End Try
 
@@ -1607,9 +1633,17 @@ Module IXNERIX_Verify
             Save_Chk = 1
             Exit Sub
         Else
-            ' This test is a separate If rather than part of the Else chain, but its Exit Sub
-            ' gives the same stop-at-first-difference result.
+            ' These three tests are separate Ifs rather than part of the Else chain, but their Exit
+            ' Sub gives the same stop-at-first-difference result.
             If T_Unit_Add.Trim <> Unit_Add.Trim Then
+                Save_Chk = 1
+                Exit Sub
+            End If
+            If T_Unit_City.Trim <> Unit_City.Trim Then
+                Save_Chk = 1
+                Exit Sub
+            End If
+            If T_Unit_Zip.Trim <> Unit_Zip.Trim Then
                 Save_Chk = 1
                 Exit Sub
             End If
@@ -1651,7 +1685,7 @@ Module IXNERIX_Verify
                                             Exit Sub
 
                                         Else
-                                            If T_Tnt6.Trim <> Tnt6 Then
+                                            If T_Tnt6.Trim <> Tnt6.Trim Then
                                                 Save_Chk = 1
                                                 Exit Sub
 

@@ -7,9 +7,11 @@ Public Class EntryTests
     Public Sub Complete_entry_packs_the_members_into_the_first_slots()
         Fresh()
         Enter_Lease()
+        Tnt3A = 1
         Varify_Info()
         Assert.Equal(0, Cncl)
         Assert.Equal({"Ann Head", "Bob Spouse", "Cal Child", ""}, {Tnt1, Tnt2, Tnt3, Tnt4})
+        Assert.Equal({1, 1, 0}, {Tnt1A, Tnt2A, Tnt3A})
         Assert.Equal({"03151980", "07041982", "12012010", ""}, {Tnt1_BD, Tnt2_BD, Tnt3_BD, Tnt4_BD})
         Assert.Equal({"Head", "Spouse", "Dependent", ""}, {Tnt1_RHead, Tnt2_RHead, Tnt3_RHead, Tnt4_RHead})
         Assert.Equal("", Tnt6)

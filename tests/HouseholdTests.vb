@@ -18,7 +18,15 @@ Public Class HouseholdTests
         Dialogs.Fire(Lease.Cmd_Clear, "OnClick")
         Assert.Equal({"", ""}, {Lease.Tx3.Text, Tnt1})
 
-        Assert.Equal({"IXNERIX_TntSel"}, Dialogs.Run(Sub() Dialogs.Fire(Lease.Cmd_Retrieve, "OnClick"), AddressOf Pick_First))
+        ' A household stored without a lease date is listed too.
+        Rows("RRHAKSTNTINFO.MDB", "Insert Into Tnt_Info (Tnt_ID, Proj_ID, Unit_No) Values (?, ?, ?)", 9, 1, "9A")
+        Dim Listed As Integer = 0
+        Assert.Equal({"IXNERIX_TntSel"}, Dialogs.Run(Sub() Dialogs.Fire(Lease.Cmd_Retrieve, "OnClick"),
+            Sub(F As Form)
+                Listed = DirectCast(F, IXNERIX_TntSel).ListBox1.Items.Count
+                Pick_First(F)
+            End Sub))
+        Assert.Equal(2, Listed)
         Assert.Equal({"Ann Head", "Bob Spouse", "Cal Child", ""}, {Lease.Tx3.Text, Lease.Tx6.Text, Lease.Tx9.Text, Lease.Tx12.Text})
         Assert.Equal({"03/15/1980", "Spouse", "02/01/2025", "500.00"}, {Lease.Tx4.Text, Lease.Tx8.Text, Lease.Tx28.Text, Lease.Tx30.Text})
         Assert.Equal(1, Tnt_ID)
@@ -73,6 +81,11 @@ Public Class HouseholdTests
         Assert.Equal(0, Save_Chk)
 
         Tnt2 = "Bob Renamed"
+        Check_If_Saved()
+        Assert.Equal(1, Save_Chk)
+
+        Tnt2 = "Bob Spouse"
+        Unit_City = "Othertown"
         Check_If_Saved()
         Assert.Equal(1, Save_Chk)
     End Sub
