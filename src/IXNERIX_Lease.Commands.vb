@@ -10,8 +10,6 @@ Imports System.Diagnostics
 Partial Public Class IXNERIX_Lease
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     ''' <summary>
     ''' Enter and Down both move to the next amount box, and Up moves to the previous one. Each
     ''' target is checked with CanFocus first, so a disabled or hidden box is skipped silently and
@@ -226,8 +224,8 @@ Partial Public Class IXNERIX_Lease
         Else
             ' The MMDDYYYY digits are rearranged into year, month and day joined by commas before
             ' IsDate checks them: 03151990 becomes 1990,03,15.
-            Dim dt As String = Mid(Tx39.Text, 5, 4) & "," & Mid(Tx39.Text, 1, 2) & "," & Mid(Tx39.Text, 3, 2)
-            If IsDate(dt) = True Then
+            Dim YMD_Dt As String = Mid(Tx39.Text, 5, 4) & "," & Mid(Tx39.Text, 1, 2) & "," & Mid(Tx39.Text, 3, 2)
+            If IsDate(YMD_Dt) = True Then
                 ' The stored value keeps the eight undelimited digits, 03151990, while the box
                 ' gets its slashes back as 03/15/1990.
                 Tnt9_BD = (Tx39.Text.Trim)
@@ -343,8 +341,8 @@ Partial Public Class IXNERIX_Lease
         Else
             ' Example: 12012005 is rearranged into 2005,12,01 for IsDate. On success, Tnt10_BD
             ' keeps 12012005 and the box shows 12/01/2005.
-            Dim dt As String = Mid(Tx42.Text, 5, 4) & "," & Mid(Tx42.Text, 1, 2) & "," & Mid(Tx42.Text, 3, 2)
-            If IsDate(dt) = True Then
+            Dim YMD_Dt As String = Mid(Tx42.Text, 5, 4) & "," & Mid(Tx42.Text, 1, 2) & "," & Mid(Tx42.Text, 3, 2)
+            If IsDate(YMD_Dt) = True Then
                 Tnt10_BD = (Tx42.Text.Trim)
                 Tx42.MaxLength = 10
                 Tx42.Text = Mid(Tx42.Text, 1, 2) & "/" & Mid(Tx42.Text, 3, 2) & "/" & Mid(Tx42.Text, 5, 4)
@@ -780,8 +778,8 @@ Partial Public Class IXNERIX_Lease
     End Sub
 
     Private Sub HelpTopicsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpTopicsToolStripMenuItem.Click
-        Dim S As String = Replace(App_Path.Trim, " ", "%20")
-        Process.Start((App_Path & "\HM2GO.EXE"), " /P:8810 /T:0 /PRJ:" & S & "\help\index.html")
+        Dim Prj_Path As String = Replace(App_Path.Trim, " ", "%20")
+        Process.Start((App_Path & "\HM2GO.EXE"), " /P:8810 /T:0 /PRJ:" & Prj_Path & "\help\index.html")
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click

@@ -95,8 +95,8 @@ Partial Public Class IXNERIX_Lease
         End If
         ' Rearranges MMDDYYYY into year, month and day separated by commas, so "03151985" becomes
         ' "1985,03,15". Only a True result from IsDate accepts the entry.
-        Dim Package As String = Mid$(Tx22.Text, 5, 4) + "," + Mid$(Tx22.Text, 1, 2) + "," + Mid$(Tx22.Text, 3, 2)
-        If IsDate(Package) = True Then
+        Dim YMD_Dt As String = Mid$(Tx22.Text, 5, 4) + "," + Mid$(Tx22.Text, 1, 2) + "," + Mid$(Tx22.Text, 3, 2)
+        If IsDate(YMD_Dt) = True Then
             ' The stored value is the undelimited eight-character form, not the slashed display.
             Tnt7_BD = Tx22.Text.Trim
             ' Raised to 10 before the slashes are put back so the display form fits the limit, and
@@ -218,8 +218,8 @@ Partial Public Class IXNERIX_Lease
             Return
         End If
         ' Same rearrangement: "07041990" becomes "1990,07,04" before the IsDate check.
-        Dim Package As String = Mid$(Tx25.Text, 5, 4) + "," + Mid$(Tx25.Text, 1, 2) + "," + Mid$(Tx25.Text, 3, 2)
-        If IsDate(Package) = True Then
+        Dim YMD_Dt As String = Mid$(Tx25.Text, 5, 4) + "," + Mid$(Tx25.Text, 1, 2) + "," + Mid$(Tx25.Text, 3, 2)
+        If IsDate(YMD_Dt) = True Then
             Tnt8_BD = Tx25.Text.Trim
             Tx25.MaxLength = 10
             Tx25.Text = Mid$(Tx25.Text, 1, 2) + "/" + Mid$(Tx25.Text, 3, 2) + "/" + Mid$(Tx25.Text, 5, 4)
@@ -299,8 +299,8 @@ Partial Public Class IXNERIX_Lease
         End If
         ' For "01312020" the check string is "2020,01,31". When accepted, "01312020" is kept in
         ' Entr_Dt and shown as "01/31/2020".
-        Dim Package As String = Mid$(Tx27.Text, 5, 4) + "," + Mid$(Tx27.Text, 1, 2) + "," + Mid$(Tx27.Text, 3, 2)
-        If IsDate(Package) = True Then
+        Dim YMD_Dt As String = Mid$(Tx27.Text, 5, 4) + "," + Mid$(Tx27.Text, 1, 2) + "," + Mid$(Tx27.Text, 3, 2)
+        If IsDate(YMD_Dt) = True Then
             Entr_Dt = Tx27.Text.Trim
             Tx27.MaxLength = 10
             Tx27.Text = Mid$(Tx27.Text, 1, 2) + "/" + Mid$(Tx27.Text, 3, 2) + "/" + Mid$(Tx27.Text, 5, 4)
@@ -343,8 +343,8 @@ Partial Public Class IXNERIX_Lease
             Tx28.ForeColor = Color.Black
             Return
         End If
-        Dim Package As String = Mid$(Tx28.Text, 5, 4) + "," + Mid$(Tx28.Text, 1, 2) + "," + Mid$(Tx28.Text, 3, 2)
-        If IsDate(Package) = True Then
+        Dim YMD_Dt As String = Mid$(Tx28.Text, 5, 4) + "," + Mid$(Tx28.Text, 1, 2) + "," + Mid$(Tx28.Text, 3, 2)
+        If IsDate(YMD_Dt) = True Then
             Eff_Dt = Tx28.Text.Trim
             Tx28.MaxLength = 10
             Tx28.Text = Mid$(Tx28.Text, 1, 2) + "/" + Mid$(Tx28.Text, 3, 2) + "/" + Mid$(Tx28.Text, 5, 4)
@@ -385,8 +385,8 @@ Partial Public Class IXNERIX_Lease
             Tx29.ForeColor = Color.Black
             Return
         End If
-        Dim Package As String = Mid$(Tx29.Text, 5, 4) + "," + Mid$(Tx29.Text, 1, 2) + "," + Mid$(Tx29.Text, 3, 2)
-        If IsDate(Package) = True Then
+        Dim YMD_Dt As String = Mid$(Tx29.Text, 5, 4) + "," + Mid$(Tx29.Text, 1, 2) + "," + Mid$(Tx29.Text, 3, 2)
+        If IsDate(YMD_Dt) = True Then
             End_Dt = Tx29.Text.Trim
             Tx29.MaxLength = 10
             Tx29.Text = Mid$(Tx29.Text, 1, 2) + "/" + Mid$(Tx29.Text, 3, 2) + "/" + Mid$(Tx29.Text, 5, 4)

@@ -122,8 +122,8 @@ Partial Public Class IXNERIX_Lease
             Tx4.Text = ""
             If Tx4.CanFocus Then Tx4.Focus()
         Else
-            Dim CPR1 As String = Mid(Tx4.Text, 5, 4) & "," & Mid(Tx4.Text, 1, 2) & "," & Mid(Tx4.Text, 3, 2)
-            If IsDate(CPR1) = True Then
+            Dim YMD_Dt As String = Mid(Tx4.Text, 5, 4) & "," & Mid(Tx4.Text, 1, 2) & "," & Mid(Tx4.Text, 3, 2)
+            If IsDate(YMD_Dt) = True Then
                 IXNERIX_Var.Tnt1_BD = Tx4.Text.Trim
                 Tx4.MaxLength = 10
                 Tx4.Text = Mid(Tx4.Text, 1, 2) & "/" & Mid(Tx4.Text, 3, 2) & "/" & Mid(Tx4.Text, 5, 4)
@@ -163,7 +163,7 @@ Partial Public Class IXNERIX_Lease
 
 #End Region
 
-#Region "Tenant 2"
+#Region "Tenants 2 to 6"
     Private Sub Tx6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tx6.TextChanged
     End Sub
     Private Sub Tx6_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tx6.Enter
@@ -243,8 +243,8 @@ Partial Public Class IXNERIX_Lease
         Else
             ' Reorders the MMddyyyy digits into a year,month,day string for IsDate; for example,
             ' "03151990" becomes "1990,03,15".
-            Dim CPR1 As String = Mid(Tx7.Text, 5, 4) & "," & Mid(Tx7.Text, 1, 2) & "," & Mid(Tx7.Text, 3, 2)
-            If IsDate(CPR1) = True Then
+            Dim YMD_Dt As String = Mid(Tx7.Text, 5, 4) & "," & Mid(Tx7.Text, 1, 2) & "," & Mid(Tx7.Text, 3, 2)
+            If IsDate(YMD_Dt) = True Then
                 ' Stores the eight-digit form, not the slashed display form.
                 IXNERIX_Var.Tnt2_BD = Tx7.Text.Trim
                 Tx7.MaxLength = 10
@@ -377,9 +377,9 @@ Partial Public Class IXNERIX_Lease
             If Tx10.CanFocus Then Tx10.Focus()
         Else
             ' For example, "12011985" becomes "1985,12,01" before the IsDate test.
-            Dim CPR1 As String = Mid(Tx10.Text, 5, 4) & "," & Mid(Tx10.Text, 1, 2) & "," & Mid(Tx10.Text, 3, 2)
+            Dim YMD_Dt As String = Mid(Tx10.Text, 5, 4) & "," & Mid(Tx10.Text, 1, 2) & "," & Mid(Tx10.Text, 3, 2)
 
-            If IsDate(CPR1) = True Then
+            If IsDate(YMD_Dt) = True Then
                 ' Tnt3_BD gets the bare digits, such as "12011985".
                 IXNERIX_Var.Tnt3_BD = Tx10.Text.Trim
                 Tx10.MaxLength = 10
@@ -502,8 +502,8 @@ Partial Public Class IXNERIX_Lease
             If Tx13.CanFocus Then Tx13.Focus()
         Else
             ' For example, "07042001" becomes "2001,07,04".
-            Dim CPR1 As String = Mid(Tx13.Text, 5, 4) & "," & Mid(Tx13.Text, 1, 2) & "," & Mid(Tx13.Text, 3, 2)
-            If IsDate(CPR1) = True Then
+            Dim YMD_Dt As String = Mid(Tx13.Text, 5, 4) & "," & Mid(Tx13.Text, 1, 2) & "," & Mid(Tx13.Text, 3, 2)
+            If IsDate(YMD_Dt) = True Then
                 IXNERIX_Var.Tnt4_BD = Tx13.Text.Trim
                 Tx13.MaxLength = 10
                 ' Restores the MM/dd/yyyy display that Tx13_Enter later converts back to digits.
@@ -619,8 +619,8 @@ Partial Public Class IXNERIX_Lease
         Else
             ' For example, "11301975" becomes "1975,11,30"; "11311975" would fail IsDate because
             ' November has 30 days.
-            Dim CPR1 As String = Mid(Tx16.Text, 5, 4) & "," & Mid(Tx16.Text, 1, 2) & "," & Mid(Tx16.Text, 3, 2)
-            If IsDate(CPR1) = True Then
+            Dim YMD_Dt As String = Mid(Tx16.Text, 5, 4) & "," & Mid(Tx16.Text, 1, 2) & "," & Mid(Tx16.Text, 3, 2)
+            If IsDate(YMD_Dt) = True Then
                 IXNERIX_Var.Tnt5_BD = Tx16.Text.Trim
                 Tx16.MaxLength = 10
                 ' Turns the stored digits into MM/dd/yyyy for display, such as "11/30/1975".
@@ -731,8 +731,8 @@ Partial Public Class IXNERIX_Lease
             If Tx19.CanFocus Then Tx19.Focus()
         Else
             ' For example, "01312010" becomes "2010,01,31", which IsDate accepts.
-            Dim CPR1 As String = Mid(Tx19.Text, 5, 4) & "," & Mid(Tx19.Text, 1, 2) & "," & Mid(Tx19.Text, 3, 2)
-            If IsDate(CPR1) = True Then
+            Dim YMD_Dt As String = Mid(Tx19.Text, 5, 4) & "," & Mid(Tx19.Text, 1, 2) & "," & Mid(Tx19.Text, 3, 2)
+            If IsDate(YMD_Dt) = True Then
                 IXNERIX_Var.Tnt6_BD = Tx19.Text.Trim
                 Tx19.MaxLength = 10
                 ' Becomes "01/31/2010", the form Tx19_Enter expects on the next visit.

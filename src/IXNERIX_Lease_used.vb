@@ -1,5 +1,5 @@
 Public Class IXNERIX_Lease_used
-    Private Sub IXNERIX_LIHTC_2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub IXNERIX_Lease_used_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Overwrites the designer placeholder text at load; "#,##0" groups thousands, so 1234
         ' shows as "1,234" and 0 as "0".
         Label1.Text = Format(IXNERIX_Var.Lease_Cnt, "#,##0") + " Rental Agreement Set(s) now remain !!!"

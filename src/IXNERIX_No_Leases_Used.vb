@@ -3,7 +3,7 @@ Public Class IXNERIX_No_Leases_Used
     ''' <summary>
     ''' Runs Set_Screen once when the dialog loads, before it is first shown.
     ''' </summary>
-    Private Sub IXNERIX_LIHTC_1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub IXNERIX_No_Leases_Used_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Set_Screen()
 

@@ -104,14 +104,14 @@ Public Class IXNERIX_ProjSel
     ''' changes, so reselecting project 17 keeps the current tenant.
     ''' </summary>
     Private Sub Cmd_OK_Click(sender As Object, e As EventArgs) Handles Cmd_OK.Click
-        Dim x As Double = 0
+        Dim Sel_ID As Double = 0
         Cursor = Cursors.WaitCursor
         If ListBox1.SelectedItems.Count > 0 Then
-            x = Trim(Mid(ListBox1.Text, 99, 20))
-            If x <> Proj_ID Then
+            Sel_ID = Trim(Mid(ListBox1.Text, 99, 20))
+            If Sel_ID <> Proj_ID Then
                 Tnt_ID = 0
             End If
-            Proj_ID = x
+            Proj_ID = Sel_ID
             ' Load_Info must run before the label update, since it is what sets Proj_Name.
             Call Load_Info()
             IXNERIX_Lease.Lbl_Proj.Text = Proj_Name
@@ -151,8 +151,8 @@ Public Class IXNERIX_ProjSel
     Private Sub Cmd_Help_Click(sender As Object, e As EventArgs) Handles Cmd_Help.Click
         ' Spaces are escaped only in the path passed as the help argument, while the executable
         ' path is used as is.
-        Dim S As String = Replace(App_Path.Trim, " ", "%20")
-        Process.Start((App_Path & "\HM2GO.EXE"), " /P:8810 /T:0 /PRJ:" & S & "\help\index.html?help_project_selection.htm")
+        Dim Prj_Path As String = Replace(App_Path.Trim, " ", "%20")
+        Process.Start((App_Path & "\HM2GO.EXE"), " /P:8810 /T:0 /PRJ:" & Prj_Path & "\help\index.html?help_project_selection.htm")
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
@@ -164,14 +164,14 @@ Public Class IXNERIX_ProjSel
     ''' blank.
     ''' </summary>
     Private Sub ListBox1_DoubleClick(sender As Object, e As EventArgs) Handles ListBox1.DoubleClick
-        Dim x As Double = 0
+        Dim Sel_ID As Double = 0
         If ListBox1.Text.Trim = "" Then Return
         Cursor = Cursors.WaitCursor
-        x = Trim(Mid(ListBox1.Text, 99, 20))
-        If x <> Proj_ID Then
+        Sel_ID = Trim(Mid(ListBox1.Text, 99, 20))
+        If Sel_ID <> Proj_ID Then
             Tnt_ID = 0
         End If
-        Proj_ID = x
+        Proj_ID = Sel_ID
         Call Load_Info()
         IXNERIX_Lease.Lbl_Proj.Text = Proj_Name
         Me.Close()

@@ -33,13 +33,13 @@ Public Class IXNERIX_Prt
     End Sub
 
     Private Sub Cmd_Help_Click(sender As Object, e As EventArgs) Handles Cmd_Help.Click
-        Dim Tmp As String
+        Dim Prj_Path As String
 
         ' The path becomes part of a URL-style argument, so spaces are encoded as %20, for example
         ' "C:\My App" becomes "C:\My%20App".
-        Tmp = Replace(App_Path.Trim, " ", "%20")
+        Prj_Path = Replace(App_Path.Trim, " ", "%20")
 
-        Call Process.Start((App_Path + "\HM2GO.EXE"), " /P:8810 /T:0 /PRJ:" + Tmp + "\help\index.html?help_print_options.htm")
+        Call Process.Start((App_Path + "\HM2GO.EXE"), " /P:8810 /T:0 /PRJ:" + Prj_Path + "\help\index.html?help_print_options.htm")
     End Sub
 
     ''' <summary>
@@ -101,14 +101,12 @@ Public Class IXNERIX_Prt
     ''' Rpt row holding the lease, household, rent and addendum values from shared variables.
     ''' </summary>
     Private Sub Save_Report_Data()
-        Dim Big_Name As String
-        ' TimeOfDay carries only a time of day, so the three parts below are hour, minute and
-        ' second, whatever the variable names say.
-        Dim Now_Date As Date = TimeOfDay
-        Dim TMo As String
-        Dim TDy As String
-        Dim TYr As String
-        Dim Big_WD As String
+        Dim Copy_Name As String
+        Dim Now_Time As Date = TimeOfDay
+        Dim THr As String
+        Dim TMn As String
+        Dim TSc As String
+        Dim Template_MDB As String
 
         ' Deletes the copy from any earlier run so that only one temporary file exists at a time.
         If Rpt_MDB.Trim <> "" Then
@@ -117,31 +115,31 @@ Public Class IXNERIX_Prt
             End If
         End If
 
-        TMo = Now_Date.Hour
-        TDy = Now_Date.Minute
-        TYr = Now_Date.Second
+        THr = Now_Time.Hour
+        TMn = Now_Time.Minute
+        TSc = Now_Time.Second
 
         ' Each part is padded to two digits, so 9:05:07 gives "09", "05", "07" and the file name
         ' 090507.MDB.
-        If CDbl(TMo) <= 9 Then
-            TMo = "0" + TMo
+        If CDbl(THr) <= 9 Then
+            THr = "0" + THr
         End If
-        If CDbl(TDy) <= 9 Then
-            TDy = "0" + TDy
+        If CDbl(TMn) <= 9 Then
+            TMn = "0" + TMn
         End If
-        If CDbl(TYr) <= 9 Then
-            TYr = "0" + TYr
+        If CDbl(TSc) <= 9 Then
+            TSc = "0" + TSc
         End If
 
-        Big_Name = (TMo + TDy + TYr)
+        Copy_Name = (THr + TMn + TSc)
 
-        Big_WD = App_Path + "\Lse_Data.M03"
+        Template_MDB = App_Path + "\Lse_Data.M03"
 
-        Rpt_MDB = (App_Path + "\" + Big_Name + ".MDB")
+        Rpt_MDB = (App_Path + "\" + Copy_Name + ".MDB")
 
         ' The template holds the Rpt table the report expects; writing to a copy leaves the
         ' template itself unchanged.
-        Call FileSystem.FileCopy(Big_WD, Rpt_MDB)
+        Call FileSystem.FileCopy(Template_MDB, Rpt_MDB)
 
         Try
             Sql = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Rpt_MDB & ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"

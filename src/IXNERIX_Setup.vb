@@ -75,8 +75,8 @@ Public Class IXNERIX_Setup
 
         ' Only spaces in the path are encoded, so the help path can be passed in the URL-style
         ' /PRJ argument.
-        Dim Aplx As String = Replace(App_Path.Trim(), " ", "%20")
-        Dim NProcess As Process = Process.Start(App_Path & "\" & "HM2GO.EXE", " /P:8810 /T:0 " & "/PRJ:" & Aplx & "\help\" & "index.html?help_registration.htm")
+        Dim Prj_Path As String = Replace(App_Path.Trim(), " ", "%20")
+        Process.Start(App_Path & "\" & "HM2GO.EXE", " /P:8810 /T:0 " & "/PRJ:" & Prj_Path & "\help\" & "index.html?help_registration.htm")
 
     End Sub
 

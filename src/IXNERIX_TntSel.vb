@@ -39,8 +39,8 @@ Public Class IXNERIX_TntSel
         ' Only the copy placed inside the page argument has its spaces encoded as %20, because it
         ' travels as part of a URL; the executable path given to Process.Start stays unencoded.
         ' For example, C:\My App becomes C:\My%20App.
-        Dim C_App_Path As String = Replace(App_Path.Trim, " ", "%20")
-        Process.Start(App_Path & "\HM2GO.EXE", " /P:8810 /T:0 /PRJ:" & C_App_Path & "\help\index.html?help_tenant_selection.htm")
+        Dim Prj_Path As String = Replace(App_Path.Trim, " ", "%20")
+        Process.Start(App_Path & "\HM2GO.EXE", " /P:8810 /T:0 /PRJ:" & Prj_Path & "\help\index.html?help_tenant_selection.htm")
     End Sub
 
     ''' <summary>

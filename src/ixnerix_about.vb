@@ -7,11 +7,11 @@ Public Class IXNERIX_About
     End Sub
 
     Private Sub Cmd_Help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmd_Help.Click
-        Dim T_App_Path As String
+        Dim Prj_Path As String
         ' Encoding spaces as %20 keeps the /PRJ path a single argument, while the executable path
         ' uses App_Path untrimmed.
-        T_App_Path = Replace(App_Path.Trim, " ", "%20")
-        System.Diagnostics.Process.Start(App_Path & "\HM2GO.EXE", " /P:8810 /T:0 /PRJ:" & T_App_Path & "\help\index.html?help_about.htm")
+        Prj_Path = Replace(App_Path.Trim, " ", "%20")
+        System.Diagnostics.Process.Start(App_Path & "\HM2GO.EXE", " /P:8810 /T:0 /PRJ:" & Prj_Path & "\help\index.html?help_about.htm")
     End Sub
 
     Private Sub Cmd_Reg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmd_Reg.Click
