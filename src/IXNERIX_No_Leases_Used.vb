@@ -11,8 +11,6 @@ Public Class IXNERIX_No_Leases_Used
 
 
     Private Sub Set_Screen()
-        Dim Norm_Height As Integer = 0
-        Dim Norm_Width As Integer = 0
 
     End Sub
 

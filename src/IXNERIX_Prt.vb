@@ -164,9 +164,7 @@ Public Class IXNERIX_Prt
                 ' only rows whose state has changed, which here is just the new row.
                 Sql_DA.Fill(Sql_DS, "Rpt")
 
-                Dim Sql_DT As New DataTable
-
-                Sql_DT = Sql_DS.Tables("Rpt")
+                Dim Sql_DT As DataTable = Sql_DS.Tables("Rpt")
 
                 Dim DR As DataRow = Sql_DT.NewRow
                 DR.Item("LAN") = LAN

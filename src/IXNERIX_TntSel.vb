@@ -368,13 +368,10 @@ Public Class IXNERIX_TntSel
                 DA.FillSchema(ds, SchemaType.Source, "Tnt_Info")
                 DA.Fill(ds, "Tnt_Info")
                 '--- Make a DataTable
-                Dim dt As New DataTable
-                dt = ds.Tables("Tnt_Info")
-                '--- Make a DataRow
-                Dim dr As DataRow = dt.NewRow
+                Dim dt As DataTable = ds.Tables("Tnt_Info")
                 ' Find searches by primary key, so T_TntID is matched against the table's key
                 ' column.
-                dr = dt.Rows.Find(T_TntID)
+                Dim dr As DataRow = dt.Rows.Find(T_TntID)
                 dr.Delete()
                 ' Update sends only the rows in Deleted state, here the single row marked above.
                 DA.Update(dt)

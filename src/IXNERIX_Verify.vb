@@ -870,18 +870,11 @@ Module IXNERIX_Verify
 
             '************* Create DataTable and copy DataSet into it **************
 
-            Dim TntInfoTable As New DataTable()
-            ' The new DataTable is replaced by the table inside MyDataSet, so the later edit and
-            ' Update act on the rows that Fill loaded.
-            TntInfoTable = MyDataSet.Tables("Tnt_Info")
+            Dim TntInfoTable As DataTable = MyDataSet.Tables("Tnt_Info")
 
             '******************** Moving Current Record to Update Template **************************
-            Dim TntInfoRow As System.Data.DataRow
-            TntInfoRow = TntInfoTable.NewRow()
-
-            ' Find returns the loaded row whose primary key equals Tnt_ID. The row from NewRow
-            ' above is never added to the table.
-            TntInfoRow = TntInfoTable.Rows.Find(Tnt_ID)
+            ' Find returns the loaded row whose primary key equals Tnt_ID.
+            Dim TntInfoRow As System.Data.DataRow = TntInfoTable.Rows.Find(Tnt_ID)
 
             ' BeginEdit and EndEdit group the field changes so the row's Modified state is set
             ' once before Update turns it into an UPDATE.
@@ -1081,8 +1074,7 @@ Module IXNERIX_Verify
 
                 '************* Create DataTable and copy DataSet into it **************
 
-                Dim Tnt_InfoTable As New DataTable()
-                Tnt_InfoTable = MyDataSet.Tables("Tnt_Info")
+                Dim Tnt_InfoTable As DataTable = MyDataSet.Tables("Tnt_Info")
 
                 Dim Tnt_InfoRow As System.Data.DataRow
                 Tnt_InfoRow = Tnt_InfoTable.NewRow()
